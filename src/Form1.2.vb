@@ -378,6 +378,64 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Empties the list and zeroes every count, so the next click on any button adds a fresh line
+    ''' at 1.
+    ''' </summary>
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+
+        ListBox1.Items.Clear()
+        Array.Clear(Potion_vals, 0, Potion_vals.Length)
+    End Sub
+
+    ''' <summary>
+    ''' Crafts one of the selected potion. Del_Click's chain finds the line's row and column: it
+    ''' removes the line and zeroes that one count, which then goes back one lower, with its line
+    ''' rewritten in the same place. A line at 1 stays deleted, as Del_Click leaves it.
+    ''' </summary>
+    Private Sub Craft1_Click(sender As Object, e As EventArgs) Handles Craft1.Click
+
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
+        Dim index As Integer = ListBox1.SelectedIndex
+        Dim sel As String = CStr(ListBox1.Items(index))
+        Dim before As Integer(,) = CType(Potion_vals.Clone(), Integer(,))
+        Del_Click(sender, e)
+
+        For gem As Integer = 0 To 21
+            For type As Integer = 0 To 4
+                If before(gem, type) > 1 AndAlso Potion_vals(gem, type) = 0 Then
+                    Potion_vals(gem, type) = before(gem, type) - 1
+                    ' The text after the count is kept as it is, name and description padded.
+                    ListBox1.Items.Insert(index, String.Format("{0, -2} {1}", Potion_vals(gem, type), sel.Substring(CStr(before(gem, type)).Length).TrimStart()))
+                    ListBox1.SelectedIndex = index
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Orders the lines A to Z by the gem-size name, the text after the count.
+    ''' </summary>
+    Private Sub Sort_Click(sender As Object, e As EventArgs) Handles Sort.Click
+
+        Dim lines As String() = ListBox1.Items.Cast(Of String)().OrderBy(Function(line) line.Substring(line.IndexOf(" "c)).TrimStart()).ToArray()
+        ListBox1.Items.Clear()
+        ListBox1.Items.AddRange(lines)
+    End Sub
+
+    ''' <summary>
+    ''' Orders the lines by grade, Low to High. Lines of one grade keep their order.
+    ''' </summary>
+    Private Sub Sortlow_Click(sender As Object, e As EventArgs) Handles Sortlow.Click
+
+        Dim lines As New List(Of String)
+        For Each size As String In {"-Shard", "-Pebble", "-Stone", "-Rock"}
+            lines.AddRange(ListBox1.Items.Cast(Of String)().Where(Function(line) line.Contains(size)))
+        Next
+        ListBox1.Items.Clear()
+        ListBox1.Items.AddRange(lines.ToArray())
+    End Sub
+
+    ''' <summary>
     ''' Each handler passes the row, column, gem-size name and description. The name must be the one
     ''' Del_Click tests for the same row and column, or deleting the line will not reset its count.
     ''' </summary>

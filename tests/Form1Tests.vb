@@ -95,4 +95,89 @@ Public Class Form1Tests
                           Line(1, "Jade-Pebble", "Med Potion of Speed")}, Lines(form))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Clear_empties_the_list_and_zeroes_every_count()
+        Using form As New Form1()
+            form.Show()
+            form.Ruby1.PerformClick()
+            form.Ruby1.PerformClick()
+            form.Button7.PerformClick()
+            Assert.Empty(Lines(form))
+
+            form.Ruby1.PerformClick()
+            Assert.Equal({Line(1, "Ruby-Shard", "Low Potion of Healing")}, Lines(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Craft_lowers_the_selected_count_in_place_and_removes_a_line_at_one()
+        Using form As New Form1()
+            form.Show()
+            form.Jade1.PerformClick()
+            For i As Integer = 1 To 10
+                form.Ruby3.PerformClick()
+            Next
+            form.Opal4.PerformClick()
+
+            form.ListBox1.SelectedIndex = 1
+            form.Craft1.PerformClick()
+            Assert.Equal(Line(9, "Ruby-Stone", "High Potion of Healing"), Lines(form)(1))
+            form.Ruby3.PerformClick()
+            Assert.Equal(Line(10, "Ruby-Stone", "High Potion of Healing"), Lines(form)(1))
+
+            form.ListBox1.SelectedIndex = 2
+            form.Craft1.PerformClick()
+            form.Opal4.PerformClick()
+            Assert.Equal({Line(1, "Jade-Shard", "Low Potion of Speed"),
+                          Line(10, "Ruby-Stone", "High Potion of Healing"),
+                          Line(1, "Opal-Rock", "V.High Potion of Sharpness")}, Lines(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Craft_with_nothing_selected_changes_nothing()
+        Using form As New Form1()
+            form.Show()
+            form.Jade1.PerformClick()
+            form.Jade1.PerformClick()
+            form.ListBox1.SelectedIndex = -1
+            form.Craft1.PerformClick()
+            Assert.Equal({Line(2, "Jade-Shard", "Low Potion of Speed")}, Lines(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Sort_AZ_orders_lines_by_name_and_later_clicks_raise_the_right_line()
+        Using form As New Form1()
+            form.Show()
+            form.Ruby1.PerformClick()
+            form.Amber4.PerformClick()
+            form.Amber4.PerformClick()
+            form.Jade3.PerformClick()
+            form.Sort.PerformClick()
+            form.Ruby1.PerformClick()
+            Assert.Equal({Line(2, "Amber-Rock", "V.High Potion of Understanding"),
+                          Line(1, "Jade-Stone", "High Potion of Speed"),
+                          Line(2, "Ruby-Shard", "Low Potion of Healing")}, Lines(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Sort_LH_orders_lines_by_grade_keeping_the_order_within_a_grade()
+        Using form As New Form1()
+            form.Show()
+            form.Ruby4.PerformClick()
+            form.Opal1.PerformClick()
+            form.Jade3.PerformClick()
+            form.Amber2.PerformClick()
+            form.Azu1.PerformClick()
+            form.Sortlow.PerformClick()
+            Assert.Equal({Line(1, "Opal-Shard", "Low Potion of Sharpness"),
+                          Line(1, "Azurite-Shard", "Low Potion of Fortitude"),
+                          Line(1, "Amber-Pebble", "Med Potion of Understanding"),
+                          Line(1, "Jade-Stone", "High Potion of Speed"),
+                          Line(1, "Ruby-Rock", "V.High Potion of Healing")}, Lines(form))
+        End Using
+    End Sub
 End Class
