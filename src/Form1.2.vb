@@ -436,6 +436,41 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Each gem's panel is six controls named after it: its label, its four size buttons and its
+    ''' effect text.
+    ''' </summary>
+    Dim Gem_names() As String = {"Amber", "Ame", "Aqua", "Aven", "Azu", "Citrine", "Diamond", "Emerald", "Fluo", "Garnet", "Jade",
+        "Jasper", "Opal", "Pearl", "Peridot", "Rhodonite", "Ruby", "Sapphire", "Spinel", "Tanzanite", "Tourmaline"}
+
+    ''' <summary>
+    ''' Shows the panels of the given gems and hides every other gem panel.
+    ''' </summary>
+    Private Sub Gem_Filter(ParamArray shown() As String)
+
+        For Each gem As String In Gem_names
+            For Each part As String In {"label", "1", "2", "3", "4", "text"}
+                Controls(gem & part).Visible = shown.Contains(gem)
+            Next
+        Next
+    End Sub
+
+    Private Sub Stats_Click(sender As Object, e As EventArgs) Handles Stats.Click
+        Gem_Filter("Amber", "Ame", "Aven", "Azu", "Jasper", "Rhodonite")
+    End Sub
+
+    Private Sub Physical_Click(sender As Object, e As EventArgs) Handles Physical.Click
+        Gem_Filter("Diamond", "Fluo", "Jade", "Opal", "Peridot", "Spinel", "Tanzanite")
+    End Sub
+
+    Private Sub Spellcasting_Click(sender As Object, e As EventArgs) Handles Spellcasting.Click
+        Gem_Filter("Pearl", "Sapphire")
+    End Sub
+
+    Private Sub Resetfilt_Click(sender As Object, e As EventArgs) Handles Resetfilt.Click
+        Gem_Filter(Gem_names)
+    End Sub
+
+    ''' <summary>
     ''' Each handler passes the row, column, gem-size name and description. The name must be the one
     ''' Del_Click tests for the same row and column, or deleting the line will not reset its count.
     ''' </summary>

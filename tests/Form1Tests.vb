@@ -180,4 +180,42 @@ Public Class Form1Tests
                           Line(1, "Ruby-Rock", "V.High Potion of Healing")}, Lines(form))
         End Using
     End Sub
+
+    Private Shared ReadOnly Gems As String() = {"Amber", "Ame", "Aqua", "Aven", "Azu", "Citrine", "Diamond", "Emerald", "Fluo", "Garnet",
+        "Jade", "Jasper", "Opal", "Pearl", "Peridot", "Rhodonite", "Ruby", "Sapphire", "Spinel", "Tanzanite", "Tourmaline"}
+
+    ''' <summary>The gems whose six panel controls are all visible; fails on a half-shown panel.</summary>
+    Private Shared Function ShownGems(form As Form1) As String()
+        Return Gems.Where(Function(gem)
+                              Dim parts = {"label", "1", "2", "3", "4", "text"}.Select(Function(part) form.Controls(gem & part).Visible).Distinct().ToArray()
+                              Assert.Single(parts)
+                              Return parts(0)
+                          End Function).ToArray()
+    End Function
+
+    <Theory>
+    <InlineData("Stats", "Amber Ame Aven Azu Jasper Rhodonite")>
+    <InlineData("Physical", "Diamond Fluo Jade Opal Peridot Spinel Tanzanite")>
+    <InlineData("Spellcasting", "Pearl Sapphire")>
+    Public Sub Filter_shows_only_its_gems_panels_and_leaves_the_list(button As String, gems As String)
+        Using form As New Form1()
+            form.Show()
+            form.Ruby1.PerformClick()
+            form.Spellcasting.PerformClick()
+            CType(form.Controls(button), Button).PerformClick()
+            Assert.Equal(gems.Split(" "c), ShownGems(form))
+            Assert.True(form.ListBox1.Visible AndAlso form.Infobox.Visible AndAlso form.Label1.Visible)
+            Assert.Equal({Line(1, "Ruby-Shard", "Low Potion of Healing")}, Lines(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Reset_shows_all_gem_panels_again()
+        Using form As New Form1()
+            form.Show()
+            form.Physical.PerformClick()
+            form.Resetfilt.PerformClick()
+            Assert.Equal(Gems, ShownGems(form))
+        End Using
+    End Sub
 End Class
