@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Gem_potions
-
 ''' <summary>
 ''' Drives Form1 as a user does: the form is shown, its buttons are clicked with PerformClick and a
 ''' list line is selected before its Click is raised.
