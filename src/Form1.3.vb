@@ -2,12 +2,11 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Only ListBox1.Click is handled, so the box is rebuilt only when a click raises that event. A
-    ''' selection change that raises no Click, such as moving with the arrow keys, leaves the box
-    ''' describing the item that was last clicked. The whole potion table lives in this one If
+    ''' The box is rebuilt on a click and on every selection change, so moving with the arrow keys
+    ''' describes the newly selected item too. The whole potion table lives in this one If
     ''' chain: 21 gems in alphabetical order, times four sizes, gives 84 branches.
     ''' </summary>
-    Private Sub Info_disp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.Click
+    Private Sub Info_disp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.Click, ListBox1.SelectedIndexChanged
         ' "blank" contains none of the gem keys. With nothing selected, every test below fails and
         ' the box keeps its current text rather than being cleared.
         Dim selected_item As String = "blank"
@@ -672,7 +671,7 @@ Partial Public Class Form1
             Infobox.AppendText(String.Format("Everyone in radius can cast Dominate Beast for 1 hour (DC 15, no concentration) until the end of their next turn" & vbNewLine))
         ElseIf selected_item.Contains("Garnet-Rock") Then
             Infobox.Text = String.Format("Very High Potion of Mind Control" & vbNewLine)
-            Infobox.AppendText(String.Format("Everyone in radius can cast Dominate Monster for 1 hour (DC 15 w/ Disadvantage, no concentration) until the end of your next turn" & vbNewLine))
+            Infobox.AppendText(String.Format("You can cast Dominate Monster for 1 hour (DC 15 w/ Disadvantage, no concentration) until the end of your next turn" & vbNewLine))
             Infobox.AppendText(String.Format(vbNewLine))
             Infobox.AppendText(String.Format("Very High Contact Potion of Mind Control" & vbNewLine))
             ' The spell ladder has only three rungs, so Very High Contact stays at Monster. Super
