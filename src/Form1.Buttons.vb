@@ -381,7 +381,7 @@ Partial Public Class Form1
     ''' Empties the list and zeroes every count, so the next click on any button adds a fresh line
     ''' at 1.
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+    Private Sub Clear_Click(sender As Object, e As EventArgs) Handles Clear.Click
 
         ListBox1.Items.Clear()
         Array.Clear(Potion_vals, 0, Potion_vals.Length)

@@ -19,7 +19,7 @@ Partial Class Form1
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Del = New System.Windows.Forms.Button()
         Me.Craft1 = New System.Windows.Forms.Button()
-        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Clear = New System.Windows.Forms.Button()
         Me.Amberinfo = New System.Windows.Forms.ToolTip(Me.components)
         Me.Ametext = New System.Windows.Forms.Label()
         Me.Ame4 = New System.Windows.Forms.Button()
@@ -252,14 +252,14 @@ Partial Class Form1
         Me.Craft1.Text = "Craft"
         Me.Craft1.UseVisualStyleBackColor = True
         '
-        'Button7
+        'Clear
         '
-        Me.Button7.Location = New System.Drawing.Point(965, 331)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(60, 23)
-        Me.Button7.TabIndex = 11
-        Me.Button7.Text = "Clear"
-        Me.Button7.UseVisualStyleBackColor = True
+        Me.Clear.Location = New System.Drawing.Point(965, 331)
+        Me.Clear.Name = "Clear"
+        Me.Clear.Size = New System.Drawing.Size(60, 23)
+        Me.Clear.TabIndex = 11
+        Me.Clear.Text = "Clear"
+        Me.Clear.UseVisualStyleBackColor = True
         '
         'Ametext
         '
@@ -1631,7 +1631,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Ame2)
         Me.Controls.Add(Me.Ame1)
         Me.Controls.Add(Me.Amelabel)
-        Me.Controls.Add(Me.Button7)
+        Me.Controls.Add(Me.Clear)
         Me.Controls.Add(Me.Craft1)
         Me.Controls.Add(Me.Del)
         Me.Controls.Add(Me.Label3)
@@ -1661,7 +1661,7 @@ Partial Class Form1
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Del As System.Windows.Forms.Button
     Friend WithEvents Craft1 As System.Windows.Forms.Button
-    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Clear As System.Windows.Forms.Button
     Friend WithEvents Amberinfo As System.Windows.Forms.ToolTip
     Friend WithEvents Ametext As System.Windows.Forms.Label
     Friend WithEvents Ame4 As System.Windows.Forms.Button

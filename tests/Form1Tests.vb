@@ -99,7 +99,7 @@ Public Class Form1Tests
             form.Show()
             form.Ruby1.PerformClick()
             form.Ruby1.PerformClick()
-            form.Button7.PerformClick()
+            form.Clear.PerformClick()
             Assert.Empty(Lines(form))
 
             form.Ruby1.PerformClick()
