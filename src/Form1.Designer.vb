@@ -20,7 +20,7 @@ Partial Class Form1
         Me.Del = New System.Windows.Forms.Button()
         Me.Craft1 = New System.Windows.Forms.Button()
         Me.Clear = New System.Windows.Forms.Button()
-        Me.Amberinfo = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Geminfo = New System.Windows.Forms.ToolTip(Me.components)
         Me.Ametext = New System.Windows.Forms.Label()
         Me.Ame4 = New System.Windows.Forms.Button()
         Me.Ame3 = New System.Windows.Forms.Button()
@@ -1662,7 +1662,7 @@ Partial Class Form1
     Friend WithEvents Del As System.Windows.Forms.Button
     Friend WithEvents Craft1 As System.Windows.Forms.Button
     Friend WithEvents Clear As System.Windows.Forms.Button
-    Friend WithEvents Amberinfo As System.Windows.Forms.ToolTip
+    Friend WithEvents Geminfo As System.Windows.Forms.ToolTip
     Friend WithEvents Ametext As System.Windows.Forms.Label
     Friend WithEvents Ame4 As System.Windows.Forms.Button
     Friend WithEvents Ame3 As System.Windows.Forms.Button

@@ -55,7 +55,7 @@ Public Class Form1Tests
     Public Sub Size_button_tooltip_is_its_strength_after_load()
         Using form As New Form1()
             form.Show()
-            Assert.Equal("10d4+20 HP", form.Amberinfo.GetToolTip(form.Ruby4))
+            Assert.Equal("10d4+20 HP", form.Geminfo.GetToolTip(form.Ruby4))
         End Using
     End Sub
 
