@@ -400,8 +400,8 @@ Partial Public Class Form1
         Dim before As Integer(,) = CType(Potion_vals.Clone(), Integer(,))
         Del_Click(sender, e)
 
-        For gem As Integer = 0 To 21
-            For type As Integer = 0 To 4
+        For gem As Integer = 0 To Potion_vals.GetUpperBound(0)
+            For type As Integer = 0 To Potion_vals.GetUpperBound(1)
                 If before(gem, type) > 1 AndAlso Potion_vals(gem, type) = 0 Then
                     Potion_vals(gem, type) = before(gem, type) - 1
                     ' The text after the count is kept as it is, name and description padded.
